@@ -1,0 +1,67 @@
+Public Class frmtask5
+
+    Dim flagA, flagB, flagC As Boolean
+
+    Private Sub cmdCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
+        ' Exact text: spaces or an empty answer count as wrong.
+        If txtanswera.Text = "26" Then
+            flagA = True
+            imgCheck1.Visible = True
+            imgWrong1.Visible = False
+        Else
+            flagA = False
+            imgWrong1.Visible = True
+            imgCheck1.Visible = False
+        End If
+        If txtanswerb.Text = "160" Then
+            flagB = True
+            imgCheck2.Visible = True
+            imgWrong2.Visible = False
+        Else
+            flagB = False
+            imgWrong2.Visible = True
+            imgCheck2.Visible = False
+        End If
+        If txtanswerc.Text = "12" Then
+            flagC = True
+            imgCheck3.Visible = True
+            imgWrong3.Visible = False
+        Else
+            flagC = False
+            imgWrong3.Visible = True
+            imgCheck3.Visible = False
+        End If
+        If flagA And flagB And flagC Then
+            cmdContinue.Visible = True
+        End If
+    End Sub
+
+    Private Sub cmdContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdContinue.Click
+        If ProceedFlag = False Then
+            TaskCount = TaskCount + 1
+            ProceedFlag = True
+        End If
+        map.Show()
+        calculator.Hide()
+        map.cmdNext.Visible = True
+        sound.PlaySoundFile("map.wav")
+        flagA = False
+        flagB = False
+        flagC = False
+        imgWrong1.Visible = False
+        imgWrong2.Visible = False
+        imgWrong3.Visible = False
+        imgCheck1.Visible = False
+        imgCheck2.Visible = False
+        imgCheck3.Visible = False
+        cmdContinue.Visible = False
+        txtanswera.Text = ""
+        txtanswerb.Text = ""
+        txtanswerc.Text = ""
+        Me.Hide()
+    End Sub
+
+    Private Sub cmdPegasus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPegasus.Click
+        draw.Show()
+    End Sub
+End Class
