@@ -46,7 +46,7 @@ Public Class frmtask9
             ProceedFlag = True
         End If
         map.Show()
-        calculator.Close()
+        calculator.Hide()
         map.cmdNext.Visible = True
         sound.PlaySoundFile("map.wav")
         ' The form is hidden, not closed, so everything is cleared for the next visit.
