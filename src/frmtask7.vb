@@ -64,9 +64,9 @@ Public Class frmtask7
         imgWrong1.Visible = False
         imgwrong2.Visible = False
         imgwrong3.Visible = False
-        txtanswera.Visible = False
-        txtanswerb.Visible = False
-        txtanswerc.Visible = False
+        txtanswera.Text = ""
+        txtanswerb.Text = ""
+        txtanswerc.Text = ""
         cmdContinue.Visible = False
         flagA = False
         flagB = False
