@@ -361,6 +361,9 @@ Partial Class frmHades
         'frmHades
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        ' Mono scales a form whose default font measures wider than the designer's, and this
+        ' screen's code moves its pictures to fixed pixel positions.
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(1024, 780)
         Me.Controls.Add(Me.PictureBox11)

@@ -249,6 +249,9 @@ Partial Class frmMap
         'frmMap
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        ' Mono scales a form whose default font measures wider than the designer's, and this
+        ' screen's code moves its pictures to fixed pixel positions.
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(1024, 780)
