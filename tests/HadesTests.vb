@@ -1,0 +1,70 @@
+Public Class HadesTests
+
+    ''' <summary>
+    ''' A battle as the rules screen starts it, with Hades held still in line with the horse.
+    ''' </summary>
+    Private Function Battle() As frmHades
+        StandOn(13)
+        Dim hades As New frmHades
+        hades.Show()
+        hades.Timer3.Enabled = False
+        hades.imgHades1.Top = hades.imgHorse.Top
+        Return hades
+    End Function
+
+    <Fact>
+    Public Sub HorseMovesWithinItsBoundsAndSpaceShootsAnArrow()
+        Using hades As frmHades = Battle()
+            Press(hades, Keys.Up)
+            Press(hades, Keys.Up)
+            Assert.Equal(-7, hades.imgHorse.Top)
+            For i As Integer = 1 To 40
+                Press(hades, Keys.Down)
+            Next
+            Assert.Equal(473, hades.imgHorse.Top)
+            Press(hades, Keys.Space)
+            Assert.True(hades.imgArrow.Visible And hades.Timer1.Enabled)
+            Assert.Equal(513, hades.imgArrow.Top)
+            Assert.Equal("99999", hades.lblArrows.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrowsTakeHadesLivesAndTheHitAfterHisLastEndsTheGame()
+        Using hades As frmHades = Battle()
+            Press(hades, Keys.Space)
+            Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+            Assert.Equal("19 x", hades.lblHadesLives.Text)
+            Assert.True(hades.imgArrow.Right >= hades.imgHades1.Left)
+            For hit As Integer = 2 To 20
+                Press(hades, Keys.Space)
+                Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+            Next
+            Assert.Equal("0 x", hades.lblHadesLives.Text)
+            Assert.True(hades.Visible)
+            Press(hades, Keys.Space)
+            Assert.True(WaitFor(Function() finish.Visible))
+            Assert.False(hades.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArrowThatMissesHadesTakesNoLife()
+        Using hades As frmHades = Battle()
+            hades.imgHades1.Top = hades.imgHorse.Top + 200
+            Press(hades, Keys.Space)
+            Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+            Assert.Equal("20 x", hades.lblHadesLives.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LightningThatReachesTheHorseTakesOneLife()
+        Using hades As frmHades = Battle()
+            hades.Timer3.Enabled = True
+            Assert.True(WaitFor(Function() hades.lblHercLives.Text <> "x 30"))
+            Assert.Equal("x 29", hades.lblHercLives.Text)
+        End Using
+    End Sub
+
+End Class
