@@ -30,7 +30,7 @@ Partial Class frmDraw
         Me.picPad.BackColor = System.Drawing.Color.White
         Me.picPad.Location = New System.Drawing.Point(8, 8)
         Me.picPad.Name = "picPad"
-        Me.picPad.Size = New System.Drawing.Size(504, 160)
+        Me.picPad.Size = New System.Drawing.Size(504, 134)
         Me.picPad.TabIndex = 0
         Me.picPad.TabStop = False
         '
@@ -59,13 +59,14 @@ Partial Class frmDraw
         'frmDraw
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(624, 176)
+        Me.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.ClientSize = New System.Drawing.Size(624, 150)
         Me.ControlBox = False
         Me.Controls.Add(Me.picPad)
         Me.Controls.Add(Me.cmdClear)
         Me.Controls.Add(Me.cmdClose)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Location = New System.Drawing.Point(200, 580)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Location = New System.Drawing.Point(200, 630)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         Me.Name = "frmDraw"

@@ -241,6 +241,7 @@ Partial Class frmcalculator
         'frmcalculator
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.BackColor = System.Drawing.Color.DarkSlateGray
         Me.ClientSize = New System.Drawing.Size(188, 264)
         Me.ControlBox = False
         Me.Controls.Add(Me.txtDisplay)
@@ -261,8 +262,8 @@ Partial Class frmcalculator
         Me.Controls.Add(Me.cmdSubtract)
         Me.Controls.Add(Me.cmdAdd)
         Me.Controls.Add(Me.cmdClear)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Location = New System.Drawing.Point(828, 240)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Location = New System.Drawing.Point(836, 0)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         Me.Name = "frmcalculator"

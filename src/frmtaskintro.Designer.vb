@@ -29,9 +29,9 @@ Partial Class frmtaskintro
         '
         Me.Label1.BackColor = System.Drawing.Color.White
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(112, 96)
+        Me.Label1.Location = New System.Drawing.Point(96, 288)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(800, 440)
+        Me.Label1.Size = New System.Drawing.Size(720, 240)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "How to play a task: read the lesson, then answer the three questions. Click Check to mark each answer: a tick means right, a cross means try again. When all three answers are right, ""Continue Adventure!"" appears and takes you back to the map. The calculator beside each task helps with your sums, and the Pegasus button opens a drawing pad for your working out."
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -52,7 +52,7 @@ Partial Class frmtaskintro
         Me.cmdContinue.BackColor = System.Drawing.Color.SteelBlue
         Me.cmdContinue.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdContinue.ForeColor = System.Drawing.Color.White
-        Me.cmdContinue.Location = New System.Drawing.Point(420, 600)
+        Me.cmdContinue.Location = New System.Drawing.Point(420, 540)
         Me.cmdContinue.Name = "cmdContinue"
         Me.cmdContinue.Size = New System.Drawing.Size(184, 40)
         Me.cmdContinue.TabIndex = 2
