@@ -89,7 +89,7 @@ Partial Class frmBoss1
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(0, 152)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(40, 32)
+        Me.Label3.Size = New System.Drawing.Size(40, 36)
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "1)"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -120,7 +120,7 @@ Partial Class frmBoss1
         Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(0, 264)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(40, 32)
+        Me.Label4.Size = New System.Drawing.Size(40, 36)
         Me.Label4.TabIndex = 41
         Me.Label4.Text = "2)"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -161,7 +161,7 @@ Partial Class frmBoss1
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(0, 344)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(40, 32)
+        Me.Label7.Size = New System.Drawing.Size(40, 36)
         Me.Label7.TabIndex = 45
         Me.Label7.Text = "3)"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -223,7 +223,7 @@ Partial Class frmBoss1
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.Location = New System.Drawing.Point(0, 456)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(40, 32)
+        Me.Label12.Size = New System.Drawing.Size(40, 36)
         Me.Label12.TabIndex = 50
         Me.Label12.Text = "4)"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -266,7 +266,7 @@ Partial Class frmBoss1
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label15.Location = New System.Drawing.Point(0, 592)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(40, 32)
+        Me.Label15.Size = New System.Drawing.Size(40, 36)
         Me.Label15.TabIndex = 54
         Me.Label15.Text = "5)"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

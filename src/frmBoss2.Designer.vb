@@ -100,7 +100,7 @@ Partial Class frmBoss2
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(8, 120)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(40, 32)
+        Me.Label3.Size = New System.Drawing.Size(40, 36)
         Me.Label3.TabIndex = 4
         Me.Label3.Text = "1)"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -193,7 +193,7 @@ Partial Class frmBoss2
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(8, 288)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(40, 32)
+        Me.Label6.Size = New System.Drawing.Size(40, 36)
         Me.Label6.TabIndex = 62
         Me.Label6.Text = "2)"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -255,7 +255,7 @@ Partial Class frmBoss2
         Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.Location = New System.Drawing.Point(8, 472)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(40, 32)
+        Me.Label10.Size = New System.Drawing.Size(40, 36)
         Me.Label10.TabIndex = 68
         Me.Label10.Text = "3)"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -133,7 +133,7 @@ Partial Class frmHades
         Me.lblHadesLives.ForeColor = System.Drawing.Color.White
         Me.lblHadesLives.Location = New System.Drawing.Point(846, 657)
         Me.lblHadesLives.Name = "lblHadesLives"
-        Me.lblHadesLives.Size = New System.Drawing.Size(96, 40)
+        Me.lblHadesLives.Size = New System.Drawing.Size(96, 44)
         Me.lblHadesLives.TabIndex = 44
         Me.lblHadesLives.Text = "20 x"
         Me.lblHadesLives.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -154,7 +154,7 @@ Partial Class frmHades
         Me.lblHercLives.ForeColor = System.Drawing.Color.White
         Me.lblHercLives.Location = New System.Drawing.Point(70, 657)
         Me.lblHercLives.Name = "lblHercLives"
-        Me.lblHercLives.Size = New System.Drawing.Size(96, 40)
+        Me.lblHercLives.Size = New System.Drawing.Size(96, 44)
         Me.lblHercLives.TabIndex = 42
         Me.lblHercLives.Text = "x 30"
         Me.lblHercLives.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

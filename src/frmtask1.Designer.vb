@@ -300,7 +300,7 @@ Partial Class frmtask1
 		Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Label1.Location = New System.Drawing.Point(102, 152)
 		Me.Label1.Name = "Label1"
-		Me.Label1.Size = New System.Drawing.Size(832, 40)
+		Me.Label1.Size = New System.Drawing.Size(832, 44)
 		Me.Label1.TabIndex = 29
 		Me.Label1.Text = "Length of a Line Using Non-Standard Units"
 		Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopCenter

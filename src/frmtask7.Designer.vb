@@ -62,7 +62,7 @@ Partial Class frmtask7
 		Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Label2.Location = New System.Drawing.Point(96, 144)
 		Me.Label2.Name = "Label2"
-		Me.Label2.Size = New System.Drawing.Size(832, 40)
+		Me.Label2.Size = New System.Drawing.Size(832, 44)
 		Me.Label2.TabIndex = 164
 		Me.Label2.Text = "Measuring Area with Square Units"
 		Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
