@@ -49,8 +49,14 @@ Public Class frmMap
             rise = (locationY(Task + 1) - locationY(Task)) / 32
             run = (locationX(Task + 1) - locationX(Task)) / 32
             Task = Task + 1
-            ProceedFlag = False
-            tmrFly.Enabled = True
+            ' Only the first flight onto the newest station draws back its cover. A stretch already
+            ' uncovered is flown on tmrFly1, which leaves the labels alone.
+            If Task = TaskCount And ProceedFlag Then
+                ProceedFlag = False
+                tmrFly.Enabled = True
+            Else
+                tmrFly1.Enabled = True
+            End If
             If Task < 4 Then
                 imgHerc.Image = imgHerc1.Image
                 imgHerc.SizeMode = PictureBoxSizeMode.AutoSize
@@ -167,9 +173,9 @@ Public Class frmMap
         End If
     End Sub
     ''' <summary>
-    ''' Forward moves run on this timer, which also uncovers the path. Each tick moves the hero one
-    ''' step and draws back the covering label for the segment just entered. The cover only moves
-    ''' while ProceedFlag is False.
+    ''' The first move onto a new station runs on this timer, which also uncovers the path. Each
+    ''' tick moves the hero one step and draws back the covering label for the segment just
+    ''' entered. The cover only moves while ProceedFlag is False.
     ''' </summary>
     Private Sub tmrFly_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly.Tick
         imgHerc.Top = imgHerc.Top + rise
@@ -223,7 +229,8 @@ Public Class frmMap
 
     End Sub
     ''' <summary>
-    ''' Backward moves use this timer, which moves the hero but leaves the labels as they are.
+    ''' Backward moves, and forward moves over an uncovered stretch, use this timer, which moves the
+    ''' hero but leaves the labels as they are.
     ''' </summary>
     Private Sub tmrFly1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly1.Tick
         imgHerc.Top = imgHerc.Top + rise

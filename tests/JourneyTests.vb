@@ -49,12 +49,17 @@ Public Class JourneyTests
         Assert.Equal(1, Task)
         Assert.Equal(New Point(272, 56), map.imgHerc.Location)
         Assert.True(map.lbl01.Width < coverWidth)
+        Dim uncovered As Integer = map.lbl01.Left
         Assert.False(map.cmdNext.Visible)
         map.cmdPrevious.PerformClick()
         Assert.True(WaitFor(Function() Not map.tmrFly1.Enabled))
         Assert.Equal(0, Task)
         Assert.Equal(New Point(16, 88), map.imgHerc.Location)
         Assert.True(map.cmdNext.Visible)
+        map.cmdNext.PerformClick()
+        Assert.True(WaitFor(Function() Not map.tmrFly.Enabled And Not map.tmrFly1.Enabled))
+        Assert.Equal(New Point(272, 56), map.imgHerc.Location)
+        Assert.Equal(uncovered, map.lbl01.Left)
     End Sub
 
 End Class
