@@ -96,6 +96,7 @@ Partial Class frmBoss1
         '
         'cmb1
         '
+        Me.cmb1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmb1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmb1.Items.AddRange(New Object() {"Fingertip width", "Footprints", "House length"})
         Me.cmb1.Location = New System.Drawing.Point(112, 216)
@@ -137,6 +138,7 @@ Partial Class frmBoss1
         '
         'cmb2
         '
+        Me.cmb2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmb2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmb2.Items.AddRange(New Object() {"cm", "m", "km"})
         Me.cmb2.Location = New System.Drawing.Point(112, 296)

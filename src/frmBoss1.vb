@@ -99,8 +99,8 @@ Public Class frmBoss1
             imgCheck5.Visible = False
             cmdSubmit.Text = "Submit Answers"
 
-            cmb1.Text = ""
-            cmb2.Text = ""
+            cmb1.SelectedIndex = -1
+            cmb2.SelectedIndex = -1
             cmb3.Text = ""
             cmb4.Text = ""
             cmb5.Text = ""

@@ -45,6 +45,8 @@ Public Class frmGate
         End If
         If flaga And flagb And flagc = True Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
         End If
 
     End Sub

@@ -226,6 +226,7 @@ Partial Class frmtask1
 		'
 		'cmbA
 		'
+		Me.cmbA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cmbA.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cmbA.Items.AddRange(New Object() {"Fingertip width", "Footprints", "House length"})
 		Me.cmbA.Location = New System.Drawing.Point(326, 504)

@@ -45,6 +45,8 @@ Public Class frmtask1
 		' Continue shows only after all three are right in one check.
 		If flagA = True And flagB = True And flagC = True Then
 			cmdContinue.Visible = True
+		Else
+			cmdContinue.Visible = False
 		End If
 	End Sub
 
@@ -75,9 +77,9 @@ Public Class frmtask1
 
 		cmdContinue.Visible = False
 
-		cmbA.Text = ""
-		cmbB.Text = ""
-		cmbC.Text = ""
+		cmbA.SelectedIndex = -1
+		cmbB.SelectedIndex = -1
+		cmbC.SelectedIndex = -1
 
 		Me.Hide()
 

@@ -337,6 +337,7 @@ Partial Public Class frmtask2
         '
         'cmbA
         '
+        Me.cmbA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbA.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbA.Items.AddRange(New Object() {"cm", "m", "km"})
         Me.cmbA.Location = New System.Drawing.Point(192, 592)

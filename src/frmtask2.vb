@@ -52,6 +52,8 @@ Public Class frmtask2
 
         If flagA And flagB And flagC Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
 
         End If
 
@@ -90,9 +92,9 @@ Public Class frmtask2
         imgCheck2.Visible = False
         imgCheck3.Visible = False
         cmdContinue.Visible = False
-        cmbA.Text = ""
-        cmbB.Text = ""
-        cmbC.Text = ""
+        cmbA.SelectedIndex = -1
+        cmbB.SelectedIndex = -1
+        cmbC.SelectedIndex = -1
 
 
         ' disable this form

@@ -33,6 +33,8 @@ Public Class frmtask4
         End If
         If flagA And flagB And flagC Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
         End If
     End Sub
 
@@ -55,9 +57,9 @@ Public Class frmtask4
         imgCheck2.Visible = False
         imgCheck3.Visible = False
         cmdContinue.Visible = False
-        cmbA.Text = ""
-        cmbB.Text = ""
-        cmbC.Text = ""
+        cmbA.SelectedIndex = -1
+        cmbB.SelectedIndex = -1
+        cmbC.SelectedIndex = -1
         Me.Hide()
     End Sub
 

@@ -33,6 +33,8 @@ Public Class frmtask5
         End If
         If flagA And flagB And flagC Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
         End If
     End Sub
 

@@ -43,6 +43,8 @@ Public Class frmtask7
         ' Continue appears only when all three answers are right in the same check.
         If flagA = True And flagB = True And flagC = True Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
         End If
 
     End Sub

@@ -48,8 +48,11 @@ Public Class frmtask8
             imgWrong3.Visible = True
             imgCheck3.Visible = False
         End If
-        ' Continue stays visible until cmdContinue_Click resets the form.
-        If flagA And flagB And flagC Then cmdContinue.Visible = True
+        If flagA And flagB And flagC Then
+            cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
+        End If
     End Sub
 
     Private Sub cmdContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdContinue.Click
@@ -72,9 +75,9 @@ Public Class frmtask8
         imgCheck2.Visible = False
         imgCheck3.Visible = False
         cmdContinue.Visible = False
-        cmbA.Text = ""
-        cmbB.Text = ""
-        cmbC.Text = ""
+        cmbA.SelectedIndex = -1
+        cmbB.SelectedIndex = -1
+        cmbC.SelectedIndex = -1
         Me.Hide()
     End Sub
 

@@ -36,6 +36,8 @@ Public Class frmtask9
         End If
         If flagA And flagB And flagC = True Then
             cmdContinue.Visible = True
+        Else
+            cmdContinue.Visible = False
         End If
     End Sub
 

@@ -21,6 +21,9 @@ Public Class BossTests
         Assert.True(boss1vid.Visible And Not boss12.Visible)
         boss1vid.cmdContinue.PerformClick()
         Assert.True(map.Visible And map.cmdNext.Visible And Not boss1vid.Visible)
+        map.Button2.PerformClick()
+        boss1.cmdSubmit.PerformClick()
+        Assert.Equal("cross cross cross cross cross", Marks(boss1, 5))
     End Sub
 
     <Fact>

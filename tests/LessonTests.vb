@@ -17,6 +17,9 @@ Public Class LessonTests
                 map.Button2.PerformClick()
                 Assert.True(screen.Visible And calculator.Visible)
                 Assert.True(answers.All(Function(name) Find(screen, name).Visible))
+                Click(screen, "cmdCheck")
+                Assert.Equal("cross cross cross", Marks(screen, 3))
+                Assert.False(Find(screen, "cmdContinue").Visible)
             End If
             Answer(screen, answers, right)
             Click(screen, "cmdCheck")
