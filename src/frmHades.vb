@@ -55,6 +55,7 @@ Public Class frmHades
                 Timer2.Enabled = False
                 Timer3.Enabled = False
                 Timer4.Enabled = False
+                Timer6.Enabled = False
                 imgArrow.Visible = False
                 imgLightning.Visible = False
                 ' Setting both flags to True blocks further arrows and lightning once the level is
@@ -95,7 +96,7 @@ Public Class frmHades
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Randomize()
         Dim randomAI As Integer = Int(Rnd() * 10) ''may randomly decide to shoot or move
-        If 0 <= randomAI <= 8 Then  ' hades may not always just move but may shoot too
+        If 0 <= randomAI And randomAI <= 8 Then  ' hades may not always just move but may shoot too
             If imgHorse.Top < imgHades1.Top Then 'move up
                 imgHades1.Top = imgHades1.Top - 8
                 imgHades2.Top = imgHades2.Top - 8
@@ -142,7 +143,7 @@ Public Class frmHades
             Timer4.Enabled = False
             flag1 = False
         End If
-        If hercLives = 0 Then ''if no more lives
+        If hercLives < 0 Then ''if no more lives
             MsgBox("You've learned to much throughout your journey, you are now immortal!!") ''taunting dead user
         End If
     End Sub

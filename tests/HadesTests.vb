@@ -67,4 +67,24 @@ Public Class HadesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LightningAfterTheLastLifeEndsTheBattleWithOneMessage()
+        Using hades As frmHades = Battle()
+            GetType(frmHades).GetField("hercLives", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(hades, 0)
+            Dim messages As Integer = 0
+            Using closer As New Timer With {.Interval = 20}
+                AddHandler closer.Tick, Sub()
+                                            For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(shown) shown.Modal And shown.Visible).ToList()
+                                                messages = messages + 1
+                                                box.Close()
+                                            Next
+                                        End Sub
+                closer.Start()
+                hades.Timer3.Enabled = True
+                Assert.True(WaitFor(Function() Not hades.Timer3.Enabled))
+            End Using
+            Assert.Equal(1, messages)
+        End Using
+    End Sub
+
 End Class
