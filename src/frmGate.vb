@@ -13,7 +13,7 @@ Public Class frmGate
     ''' <summary>
     ''' Each click re-marks all three answers, so no earlier result carries over.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
+    Private Sub cmdCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
         ' Exact text match: spaces, "100.0" or an empty box count as wrong.
         If txtanswera.Text = "100" Then
             flaga = True
