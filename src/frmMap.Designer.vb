@@ -31,7 +31,7 @@ Partial Class frmMap
 	Friend WithEvents lbl34 As System.Windows.Forms.Label
 	Friend WithEvents lbl23 As System.Windows.Forms.Label
 	Friend WithEvents lbl12 As System.Windows.Forms.Label
-	Friend WithEvents Button2 As System.Windows.Forms.Button
+	Friend WithEvents cmdAttempt As System.Windows.Forms.Button
 	Friend WithEvents cmdPrevious As System.Windows.Forms.Button
 	Friend WithEvents cmdNext As System.Windows.Forms.Button
 	Friend WithEvents imgHerc2 As System.Windows.Forms.PictureBox
@@ -58,7 +58,7 @@ Partial Class frmMap
         Me.lbl34 = New System.Windows.Forms.Label
         Me.lbl23 = New System.Windows.Forms.Label
         Me.lbl12 = New System.Windows.Forms.Label
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.cmdAttempt = New System.Windows.Forms.Button
         Me.cmdPrevious = New System.Windows.Forms.Button
         Me.cmdNext = New System.Windows.Forms.Button
         Me.imgHerc2 = New System.Windows.Forms.PictureBox
@@ -193,16 +193,16 @@ Partial Class frmMap
         Me.lbl12.Size = New System.Drawing.Size(192, 88)
         Me.lbl12.TabIndex = 26
         '
-        'Button2
+        'cmdAttempt
         '
-        Me.Button2.BackColor = System.Drawing.Color.SaddleBrown
-        Me.Button2.Font = New System.Drawing.Font("Arial", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.Yellow
-        Me.Button2.Location = New System.Drawing.Point(144, 726)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(136, 40)
-        Me.Button2.TabIndex = 24
-        Me.Button2.Text = "Attempt Task"
+        Me.cmdAttempt.BackColor = System.Drawing.Color.SaddleBrown
+        Me.cmdAttempt.Font = New System.Drawing.Font("Arial", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdAttempt.ForeColor = System.Drawing.Color.Yellow
+        Me.cmdAttempt.Location = New System.Drawing.Point(144, 726)
+        Me.cmdAttempt.Name = "cmdAttempt"
+        Me.cmdAttempt.Size = New System.Drawing.Size(136, 40)
+        Me.cmdAttempt.TabIndex = 24
+        Me.cmdAttempt.Text = "Attempt Task"
         '
         'cmdPrevious
         '
@@ -255,7 +255,7 @@ Partial Class frmMap
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(1024, 780)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.cmdAttempt)
         Me.Controls.Add(Me.cmdPrevious)
         Me.Controls.Add(Me.cmdNext)
         Me.Controls.Add(Me.imgHerc1)

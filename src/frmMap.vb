@@ -107,7 +107,7 @@ Public Class frmMap
             End If
         End If
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdAttempt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAttempt.Click
         If tmrFly.Enabled = False And tmrFly1.Enabled = False Then
             sound.PlaySoundFile("blank.wav")
             If Task = 0 Then
@@ -177,7 +177,7 @@ Public Class frmMap
     ''' tick moves the hero one step and draws back the covering label for the segment just
     ''' entered. The cover only moves while ProceedFlag is False.
     ''' </summary>
-    Private Sub tmrFly_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly.Tick
+    Private Sub tmrFly_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly.Tick
         imgHerc.Top = imgHerc.Top + rise
         imgHerc.Left = imgHerc.Left + run
         If Task = 1 And ProceedFlag = False Then
@@ -232,7 +232,7 @@ Public Class frmMap
     ''' Backward moves, and forward moves over an uncovered stretch, use this timer, which moves the
     ''' hero but leaves the labels as they are.
     ''' </summary>
-    Private Sub tmrFly1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly1.Tick
+    Private Sub tmrFly1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFly1.Tick
         imgHerc.Top = imgHerc.Top + rise
         imgHerc.Left = imgHerc.Left + run
         If imgHerc.Top = locationY(Task) And imgHerc.Left = locationX(Task) Then

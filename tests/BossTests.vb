@@ -3,7 +3,7 @@ Public Class BossTests
     <Fact>
     Public Sub CyclopsQuizLeadsThroughHermesSecretBackToTheMap()
         StandOn(4)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         Assert.True(boss1.Visible And calculator.Visible)
         Dim answers() As String = {"cmb1", "cmb2", "cmb3", "cmb4", "cmb5"}
         Answer(boss1, answers, {"Footprints", "m", "08", "172", "24"})
@@ -21,7 +21,7 @@ Public Class BossTests
         Assert.True(boss1vid.Visible And Not boss12.Visible)
         boss1vid.cmdContinue.PerformClick()
         Assert.True(map.Visible And map.cmdNext.Visible And Not boss1vid.Visible)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         boss1.cmdSubmit.PerformClick()
         Assert.Equal("cross cross cross cross cross", Marks(boss1, 5))
     End Sub
@@ -29,7 +29,7 @@ Public Class BossTests
     <Fact>
     Public Sub CentaurQuizLeadsThroughTheFenceBackToTheMap()
         StandOn(8)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         Assert.True(boss2.Visible And calculator.Visible)
         Dim answers() As String = {"ans1", "ans2", "ans3"}
         Answer(boss2, answers, {"22.0", "140", ""})
@@ -50,7 +50,7 @@ Public Class BossTests
     <Fact>
     Public Sub GateOpensOnTheRightAreasAndLeadsToTheBattle()
         StandOn(12)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         Assert.True(gate.Visible)
         Assert.False(calculator.Visible)
         Dim answers() As String = {"txtanswera", "txtanswerb", "txtanswerc"}

@@ -25,7 +25,7 @@ Public Class JourneyTests
     <Fact>
     Public Sub TaskIntroOpensThePadAndCountsStationZero()
         StandOn(0)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         Assert.True(taskintro.Visible And calculator.Visible)
         taskintro.cmdPegasus.PerformClick()
         Assert.True(draw.Visible)
@@ -42,7 +42,7 @@ Public Class JourneyTests
         Dim coverWidth As Integer = map.lbl01.Width
         map.cmdNext.PerformClick()
         Assert.Equal(0, Task)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         taskintro.cmdContinue.PerformClick()
         map.cmdNext.PerformClick()
         Assert.True(WaitFor(Function() Not map.tmrFly.Enabled))

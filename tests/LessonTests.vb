@@ -6,7 +6,7 @@ Public Class LessonTests
     ''' </summary>
     Private Sub PlayLesson(ByVal station As Integer, ByVal screen As Form, ByVal answers() As String, ByVal wrong() As String, ByVal right() As String)
         StandOn(station)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         Assert.True(screen.Visible And calculator.Visible And Not map.Visible)
         Answer(screen, answers, wrong)
         Click(screen, "cmdCheck")
@@ -14,7 +14,7 @@ Public Class LessonTests
         Assert.False(Find(screen, "cmdContinue").Visible)
         For completion As Integer = 1 To 2
             If completion = 2 Then
-                map.Button2.PerformClick()
+                map.cmdAttempt.PerformClick()
                 Assert.True(screen.Visible And calculator.Visible)
                 Assert.True(answers.All(Function(name) Find(screen, name).Visible))
                 Click(screen, "cmdCheck")

@@ -36,7 +36,7 @@ Public Class ToolTests
         draw.cmdClose.PerformClick()
         Assert.False(draw.Visible)
         StandOn(1)
-        map.Button2.PerformClick()
+        map.cmdAttempt.PerformClick()
         task1.cmdPegasus.PerformClick()
         Assert.True(draw.Visible)
     End Sub
