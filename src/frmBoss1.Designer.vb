@@ -31,12 +31,12 @@ Partial Class frmBoss1
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
-        Me.cmb3 = New System.Windows.Forms.TextBox
-        Me.cmb4 = New System.Windows.Forms.TextBox
+        Me.txt3 = New System.Windows.Forms.TextBox
+        Me.txt4 = New System.Windows.Forms.TextBox
         Me.Label11 = New System.Windows.Forms.Label
         Me.Label12 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
-        Me.cmb5 = New System.Windows.Forms.TextBox
+        Me.txt5 = New System.Windows.Forms.TextBox
         Me.Label14 = New System.Windows.Forms.Label
         Me.Label15 = New System.Windows.Forms.Label
         Me.Label16 = New System.Windows.Forms.Label
@@ -189,25 +189,25 @@ Partial Class frmBoss1
         Me.Label10.TabIndex = 47
         Me.Label10.Text = "Answer:"
         '
-        'cmb3
+        'txt3
         '
-        Me.cmb3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmb3.Location = New System.Drawing.Point(112, 408)
-        Me.cmb3.Name = "cmb3"
-        Me.cmb3.Size = New System.Drawing.Size(168, 26)
-        Me.cmb3.TabIndex = 48
-        Me.cmb3.Text = ""
-        Me.cmb3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txt3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt3.Location = New System.Drawing.Point(112, 408)
+        Me.txt3.Name = "txt3"
+        Me.txt3.Size = New System.Drawing.Size(168, 26)
+        Me.txt3.TabIndex = 48
+        Me.txt3.Text = ""
+        Me.txt3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'cmb4
+        'txt4
         '
-        Me.cmb4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmb4.Location = New System.Drawing.Point(112, 544)
-        Me.cmb4.Name = "cmb4"
-        Me.cmb4.Size = New System.Drawing.Size(168, 26)
-        Me.cmb4.TabIndex = 52
-        Me.cmb4.Text = ""
-        Me.cmb4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txt4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt4.Location = New System.Drawing.Point(112, 544)
+        Me.txt4.Name = "txt4"
+        Me.txt4.Size = New System.Drawing.Size(168, 26)
+        Me.txt4.TabIndex = 52
+        Me.txt4.Text = ""
+        Me.txt4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label11
         '
@@ -242,15 +242,15 @@ Partial Class frmBoss1
         " throw a rock 78 m, how much closer does he have to move towards Cyclops to be a" & _
         "ble to reach him with the rock?"
         '
-        'cmb5
+        'txt5
         '
-        Me.cmb5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmb5.Location = New System.Drawing.Point(112, 680)
-        Me.cmb5.Name = "cmb5"
-        Me.cmb5.Size = New System.Drawing.Size(168, 26)
-        Me.cmb5.TabIndex = 56
-        Me.cmb5.Text = ""
-        Me.cmb5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txt5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt5.Location = New System.Drawing.Point(112, 680)
+        Me.txt5.Name = "txt5"
+        Me.txt5.Size = New System.Drawing.Size(168, 26)
+        Me.txt5.TabIndex = 56
+        Me.txt5.Text = ""
+        Me.txt5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label14
         '
@@ -490,15 +490,15 @@ Partial Class frmBoss1
         Me.Controls.Add(Me.Label19)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.Label17)
-        Me.Controls.Add(Me.cmb5)
+        Me.Controls.Add(Me.txt5)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.Label16)
-        Me.Controls.Add(Me.cmb4)
+        Me.Controls.Add(Me.txt4)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.cmb3)
+        Me.Controls.Add(Me.txt3)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label8)
@@ -532,7 +532,7 @@ Partial Class frmBoss1
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents cmb3 As System.Windows.Forms.TextBox
+    Friend WithEvents txt3 As System.Windows.Forms.TextBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
@@ -545,8 +545,8 @@ Partial Class frmBoss1
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents cmdSubmit As System.Windows.Forms.Button
-    Friend WithEvents cmb4 As System.Windows.Forms.TextBox
-    Friend WithEvents cmb5 As System.Windows.Forms.TextBox
+    Friend WithEvents txt4 As System.Windows.Forms.TextBox
+    Friend WithEvents txt5 As System.Windows.Forms.TextBox
     Friend WithEvents cmb2 As System.Windows.Forms.ComboBox
     Friend WithEvents cmdPegasus As System.Windows.Forms.Button
     Friend WithEvents imgWrong3 As System.Windows.Forms.PictureBox

@@ -37,7 +37,7 @@ Public Class frmBoss1
                 imgWrong2.Visible = True
             End If
             ' Text is compared exactly, so "08" or " 8" counts as wrong. 58 - 27 - 23 = 8.
-            If cmb3.Text = "8" Then
+            If txt3.Text = "8" Then
                 flag(3) = True
                 imgCheck3.Visible = True
                 imgWrong3.Visible = False
@@ -47,7 +47,7 @@ Public Class frmBoss1
                 imgWrong3.Visible = True
             End If
             ' 250 - 78 = 172 metres to close.
-            If cmb4.Text = "172" Then
+            If txt4.Text = "172" Then
                 flag(4) = True
                 imgCheck4.Visible = True
                 imgWrong4.Visible = False
@@ -57,7 +57,7 @@ Public Class frmBoss1
                 imgWrong4.Visible = True
             End If
             ' 26 - 2 = 24 metres high.
-            If cmb5.Text = "24" Then
+            If txt5.Text = "24" Then
                 flag(5) = True
                 imgCheck5.Visible = True
                 imgWrong5.Visible = False
@@ -101,9 +101,9 @@ Public Class frmBoss1
 
             cmb1.SelectedIndex = -1
             cmb2.SelectedIndex = -1
-            cmb3.Text = ""
-            cmb4.Text = ""
-            cmb5.Text = ""
+            txt3.Text = ""
+            txt4.Text = ""
+            txt5.Text = ""
 
             Me.Hide()
         End If

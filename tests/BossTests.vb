@@ -5,7 +5,7 @@ Public Class BossTests
         StandOn(4)
         map.cmdAttempt.PerformClick()
         Assert.True(boss1.Visible And calculator.Visible)
-        Dim answers() As String = {"cmb1", "cmb2", "cmb3", "cmb4", "cmb5"}
+        Dim answers() As String = {"cmb1", "cmb2", "txt3", "txt4", "txt5"}
         Answer(boss1, answers, {"Footprints", "m", "08", "172", "24"})
         boss1.cmdSubmit.PerformClick()
         Assert.Equal("cross tick cross tick tick", Marks(boss1, 5))
