@@ -24,12 +24,12 @@ Partial Class frmHades
     Friend WithEvents imgHades2 As System.Windows.Forms.PictureBox
     Friend WithEvents imgArrow As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
-    Friend WithEvents Timer3 As System.Windows.Forms.Timer
-    Friend WithEvents Timer4 As System.Windows.Forms.Timer
-    Friend WithEvents Timer5 As System.Windows.Forms.Timer
-    Friend WithEvents Timer6 As System.Windows.Forms.Timer
+    Friend WithEvents tmrArrow As System.Windows.Forms.Timer
+    Friend WithEvents tmrHadesAction As System.Windows.Forms.Timer
+    Friend WithEvents tmrHadesAI As System.Windows.Forms.Timer
+    Friend WithEvents tmrLightning As System.Windows.Forms.Timer
+    Friend WithEvents tmrFire As System.Windows.Forms.Timer
+    Friend WithEvents tmrMusic As System.Windows.Forms.Timer
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
@@ -65,12 +65,12 @@ Partial Class frmHades
         Me.imgHades2 = New System.Windows.Forms.PictureBox
         Me.imgArrow = New System.Windows.Forms.PictureBox
         Me.PictureBox12 = New System.Windows.Forms.PictureBox
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer5 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer6 = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrArrow = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrHadesAction = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrHadesAI = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrLightning = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrFire = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrMusic = New System.Windows.Forms.Timer(Me.components)
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
@@ -222,31 +222,31 @@ Partial Class frmHades
         Me.PictureBox12.TabIndex = 46
         Me.PictureBox12.TabStop = False
         '
-        'Timer1
+        'tmrArrow
         '
-        Me.Timer1.Interval = 1
+        Me.tmrArrow.Interval = 1
         '
-        'Timer2
+        'tmrHadesAction
         '
-        Me.Timer2.Interval = 75
+        Me.tmrHadesAction.Interval = 75
         '
-        'Timer3
+        'tmrHadesAI
         '
-        Me.Timer3.Enabled = True
-        Me.Timer3.Interval = 150
+        Me.tmrHadesAI.Enabled = True
+        Me.tmrHadesAI.Interval = 150
         '
-        'Timer4
+        'tmrLightning
         '
-        Me.Timer4.Interval = 1
+        Me.tmrLightning.Interval = 1
         '
-        'Timer5
+        'tmrFire
         '
-        Me.Timer5.Interval = 20
+        Me.tmrFire.Interval = 20
         '
-        'Timer6
+        'tmrMusic
         '
-        Me.Timer6.Enabled = True
-        Me.Timer6.Interval = 86000
+        Me.tmrMusic.Enabled = True
+        Me.tmrMusic.Interval = 86000
         '
         'PictureBox1
         '

@@ -1,12 +1,12 @@
 Public Class frmHades
-    Dim flag, flag1 As Boolean 'variable is used in arrow motion
+    Dim arrowFlying, lightningFlying As Boolean 'variable is used in arrow motion
     Dim arrows As Integer 'the amount of arrows
     Dim hercLives, hadesLives As Integer 'both characters lives
     Dim flagFire As Boolean
 
     Private Sub frmHades_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        flag = False 'false means stand still
-        flag1 = False
+        arrowFlying = False 'false means stand still
+        lightningFlying = False
         flagFire = False
         arrows = 100000 'amount of arrows to start with
         hercLives = 30 'Hercules'lives
@@ -25,75 +25,75 @@ Public Class frmHades
             If arrows = 0 Then 'no arrows left
                 Beep()
             Else
-                If flag = False Then 'arrow stands still and he has at least 1 more arrows
+                If arrowFlying = False Then 'arrow stands still and he has at least 1 more arrows
                     arrows = arrows - 1
                     lblArrows.Text = arrows 'change the amount of arrows remaining
                     imgArrow.Top = imgHorse.Top + 40  ''horse shoots arrow, but starts at horses'middle
                     imgArrow.Left = 80 ''left of the screen right above center of horse
                     imgArrow.Visible = True ''make the arrow visible
-                    flag = True ''change status of arrow to moving
-                    Timer1.Enabled = True ''start countdown to move right by 32
+                    arrowFlying = True ''change status of arrow to moving
+                    tmrArrow.Enabled = True ''start countdown to move right by 32
                 End If
             End If
         End If
         If e.KeyCode = Keys.G Then ''secret key G
-            Timer2.Enabled = True 'starts the Hades animation
+            tmrHadesAction.Enabled = True 'starts the Hades animation
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub tmrArrow_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrArrow.Tick
         imgArrow.Left = imgArrow.Left + 32 'moves right
         ' Arrows start at Left 80 and move 32 per tick, so the first position past 904 is 912 (26
         ' ticks). Only the arrow's top edge is tested, and it must lie strictly inside Hades'
         ' height.
         If imgArrow.Left > 904 And imgHades1.Top < imgArrow.Top And imgArrow.Top < imgHades1.Top + imgHades1.Height Then 'if the arrow is close enough than it hits hades
             hadesLives = hadesLives - 1 'hades looses a life
-            Timer5.Enabled = True ''starts fire countdown for hades
+            tmrFire.Enabled = True ''starts fire countdown for hades
             ' Lives go below zero before the win, so Hades takes 21 hits from a start of 20.
             If hadesLives < 0 Then ''if no lives and you win
-                Timer1.Enabled = False 'end of level and now stop motion
-                Timer2.Enabled = False
-                Timer3.Enabled = False
-                Timer4.Enabled = False
-                Timer6.Enabled = False
+                tmrArrow.Enabled = False 'end of level and now stop motion
+                tmrHadesAction.Enabled = False
+                tmrHadesAI.Enabled = False
+                tmrLightning.Enabled = False
+                tmrMusic.Enabled = False
                 imgArrow.Visible = False
                 imgLightning.Visible = False
                 ' Setting both flags to True blocks further arrows and lightning once the level is
                 ' over.
-                flag = True
-                flag1 = True
+                arrowFlying = True
+                lightningFlying = True
                 finish.Show() ''makes finish form appear
                 sound.PlaySoundFile("blank.wav") ''stop sound
                 Me.Hide()
             Else ''keep playing
                 lblHadesLives.Text = hadesLives & " x"
                 imgArrow.Visible = False
-                Timer1.Enabled = False
-                flag = False
+                tmrArrow.Enabled = False
+                arrowFlying = False
             End If
         End If
         ' Past 1040 the arrow is beyond the 1024-wide form, so it is freed for the next shot.
         If imgArrow.Left > 1040 Then
             imgArrow.Visible = False
-            Timer1.Enabled = False
-            flag = False
+            tmrArrow.Enabled = False
+            arrowFlying = False
         End If
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Private Sub tmrHadesAction_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrHadesAction.Tick
         ' While an arrow is in flight the swap is skipped, so the first tick only restores
         ' imgHades1 and stops.
-        If imgHades1.Visible = True And flag = False Then
+        If imgHades1.Visible = True And arrowFlying = False Then
             imgHades2.Visible = True
             imgHades1.Visible = False
         Else
             imgHades1.Visible = True
             imgHades2.Visible = False
-            Timer2.Enabled = False
+            tmrHadesAction.Enabled = False
         End If
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+    Private Sub tmrHadesAI_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrHadesAI.Tick
         Randomize()
         Dim randomAI As Integer = Int(Rnd() * 10) ''may randomly decide to shoot or move
         If 0 <= randomAI And randomAI <= 8 Then  ' hades may not always just move but may shoot too
@@ -103,45 +103,45 @@ Public Class frmHades
             ElseIf imgHorse.Top > imgHades1.Top Then  'move down
                 imgHades1.Top = imgHades1.Top + 8
                 imgHades2.Top = imgHades2.Top + 8
-            ElseIf imgHorse.Top = imgHades1.Top And flag1 = False Then
-                Timer2.Enabled = True ''allows the hades action to run
+            ElseIf imgHorse.Top = imgHades1.Top And lightningFlying = False Then
+                tmrHadesAction.Enabled = True ''allows the hades action to run
                 ' The lightning begins 16 below the horse's top, inside the hit range used by
-                ' Timer4 unless the horse moves first.
+                ' tmrLightning unless the horse moves first.
                 imgLightning.Top = imgHades1.Top + 16  ''starts below arrow so i can animate
                 imgLightning.Left = 912 ''just left of Hades so he fires right at Hercules
                 imgLightning.Visible = True ''makes lightning visible
-                Timer4.Enabled = True ''starts lightning countdown
-                flag1 = True
+                tmrLightning.Enabled = True ''starts lightning countdown
+                lightningFlying = True
             End If
         End If
     End Sub
 
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+    Private Sub tmrLightning_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLightning.Tick
         imgLightning.Left = imgLightning.Left - 16 'move lightning to the left
         ' Lightning starts at 912 and moves 16 per tick, so the first position under 72 is 64 (53
         ' ticks).
         If imgLightning.Left < 72 And imgHorse.Top < imgLightning.Top And imgLightning.Top < imgHorse.Top + imgHorse.Height Then 'lightning is going to hit horse
             hercLives = hercLives - 1
             If hercLives < 0 Then 'loose game
-                Timer1.Enabled = False 'end game
-                Timer2.Enabled = False
-                Timer3.Enabled = False
-                Timer4.Enabled = False
+                tmrArrow.Enabled = False 'end game
+                tmrHadesAction.Enabled = False
+                tmrHadesAI.Enabled = False
+                tmrLightning.Enabled = False
                 imgLightning.Visible = False
                 imgArrow.Visible = False
-                flag = True
-                flag1 = True
+                arrowFlying = True
+                lightningFlying = True
             Else ''keep playing
                 lblHercLives.Text = "x " & hercLives 'change amount of herc lives
                 imgLightning.Visible = False
-                Timer4.Enabled = False ''end lightning countdown
-                flag1 = False
+                tmrLightning.Enabled = False ''end lightning countdown
+                lightningFlying = False
             End If
         End If
         If imgLightning.Left < 0 Then ''if goes past left
             imgLightning.Visible = False
-            Timer4.Enabled = False
-            flag1 = False
+            tmrLightning.Enabled = False
+            lightningFlying = False
         End If
         If hercLives < 0 Then ''if no more lives
             MsgBox("You've learned to much throughout your journey, you are now immortal!!") ''taunting dead user
@@ -151,18 +151,18 @@ Public Class frmHades
     ''' <summary>
     ''' The flash lasts two ticks: the blue fire image, then the image from imgHades.
     ''' </summary>
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
+    Private Sub tmrFire_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrFire.Tick
         If flagFire = False Then
             imgHades1.Image = imgBlueFire.Image 'when Hades loses a life, he'll change the image temporarily
             flagFire = True
         ElseIf flagFire = True Then
             imgHades1.Image = imgHades.Image
             flagFire = False
-            Timer5.Enabled = False 'ends timer 5
+            tmrFire.Enabled = False 'ends tmrFire
         End If
     End Sub
 
-    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
+    Private Sub tmrMusic_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMusic.Tick
         sound.PlaySoundFile("boss.wav") 'every 86 seconds I'll play the boss music
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class HadesTests
         StandOn(13)
         Dim hades As New frmHades
         hades.Show()
-        hades.Timer3.Enabled = False
+        hades.tmrHadesAI.Enabled = False
         hades.imgHades1.Top = hades.imgHorse.Top
         Return hades
     End Function
@@ -23,7 +23,7 @@ Public Class HadesTests
             Next
             Assert.Equal(473, hades.imgHorse.Top)
             Press(hades, Keys.Space)
-            Assert.True(hades.imgArrow.Visible And hades.Timer1.Enabled)
+            Assert.True(hades.imgArrow.Visible And hades.tmrArrow.Enabled)
             Assert.Equal(513, hades.imgArrow.Top)
             Assert.Equal("99999", hades.lblArrows.Text)
         End Using
@@ -33,12 +33,12 @@ Public Class HadesTests
     Public Sub ArrowsTakeHadesLivesAndTheHitAfterHisLastEndsTheGame()
         Using hades As frmHades = Battle()
             Press(hades, Keys.Space)
-            Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+            Assert.True(WaitFor(Function() Not hades.tmrArrow.Enabled))
             Assert.Equal("19 x", hades.lblHadesLives.Text)
             Assert.True(hades.imgArrow.Right >= hades.imgHades1.Left)
             For hit As Integer = 2 To 20
                 Press(hades, Keys.Space)
-                Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+                Assert.True(WaitFor(Function() Not hades.tmrArrow.Enabled))
             Next
             Assert.Equal("0 x", hades.lblHadesLives.Text)
             Assert.True(hades.Visible)
@@ -53,7 +53,7 @@ Public Class HadesTests
         Using hades As frmHades = Battle()
             hades.imgHades1.Top = hades.imgHorse.Top + 200
             Press(hades, Keys.Space)
-            Assert.True(WaitFor(Function() Not hades.Timer1.Enabled))
+            Assert.True(WaitFor(Function() Not hades.tmrArrow.Enabled))
             Assert.Equal("20 x", hades.lblHadesLives.Text)
         End Using
     End Sub
@@ -61,7 +61,7 @@ Public Class HadesTests
     <Fact>
     Public Sub LightningThatReachesTheHorseTakesOneLife()
         Using hades As frmHades = Battle()
-            hades.Timer3.Enabled = True
+            hades.tmrHadesAI.Enabled = True
             Assert.True(WaitFor(Function() hades.lblHercLives.Text <> "x 30"))
             Assert.Equal("x 29", hades.lblHercLives.Text)
         End Using
@@ -80,8 +80,8 @@ Public Class HadesTests
                                             Next
                                         End Sub
                 closer.Start()
-                hades.Timer3.Enabled = True
-                Assert.True(WaitFor(Function() Not hades.Timer3.Enabled))
+                hades.tmrHadesAI.Enabled = True
+                Assert.True(WaitFor(Function() Not hades.tmrHadesAI.Enabled))
             End Using
             Assert.Equal(1, messages)
         End Using
